@@ -92,6 +92,7 @@ Public Class admin_featureaccess_permissions_aspx
             form.Controls.Add(Users)
             form.Controls.Add(New LiteralControl("<br />" & vbCrLf))
             form.Controls.Add(SaveButton)
+            form.Controls.Add(New LiteralControl(" "))
         Else
             Title = "Permissions"
             form.Controls.Add(New LiteralControl("<p>No feature of Feature Access is named here.</p>" & vbCrLf))

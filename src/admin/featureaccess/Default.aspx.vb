@@ -170,17 +170,20 @@ Partial Public Class admin_featureaccess_Default
     ''' buttons share one text, so they are told apart by ID.
     ''' </summary>
     Protected Sub PermissionsButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles APIPermissionsButton.Click,
-            WinAPIPermissionsButton.Click, CreateFoldersInPasswordsHomeButton.Click, HostsTabPermissionsButton.Click, HostsPermissionsButton.Click, HostsFolderPermissionsButton.Click,
-            HostDocumentsLinkButton.Click, LinkButton1.Click, LinkButton2.Click, LinkButton3.Click,
-            LinkButton4.Click, LinkButton5.Click, LinkButton6.Click, LinkButton7.Click, LinkButton8.Click,
-            LinkButton9.Click, LinkButton26.Click, LinkButton14.Click, LinkButton10.Click, LinkButton22.Click,
-            LinkButton12.Click, LinkButton27.Click, LinkButton16.Click, LinkButton17.Click, LinkButton18.Click,
-            LinkButton28.Click, LinkButton30.Click, LinkButton23.Click, LinkButton29.Click, LinkButton36.Click,
-            LinkButton32.Click, LinkButton33.Click, LinkButton34.Click, LinkButton13.Click, LinkButton11.Click,
-            LinkButton19.Click, LinkButton31.Click, LinkButton20.Click, LinkButton35.Click, CreateSharedPasswordListsInPasswordsHomeButton.Click,
-            CreatePrivatePasswordListsInPasswordsHomeButton.Click, DragNDropButton.Click, EnablePasswordResetButton.Click,
-            ClientRSLLauncherButton.Click, WebRSLLauncherButton.Click, RecordSesssionsButton.Click,
-            RemoteSessioCredLinkButton.Click, MatchingPasswordPermissions.Click, ManualLaunchButtons.Click
+            WinAPIPermissionsButton.Click, CreateFoldersInPasswordsHomeButton.Click, HostsTabPermissionsButton.Click,
+            HostsPermissionsButton.Click, HostsFolderPermissionsButton.Click, HostDocumentsLinkButton.Click,
+            LinkButton1.Click, LinkButton2.Click, LinkButton3.Click, LinkButton4.Click, LinkButton5.Click,
+            LinkButton6.Click, LinkButton7.Click, LinkButton8.Click, LinkButton9.Click, LinkButton26.Click,
+            LinkButton14.Click, LinkButton10.Click, LinkButton22.Click, LinkButton12.Click,
+            LinkButton27.Click, LinkButton16.Click, LinkButton17.Click, LinkButton18.Click,
+            LinkButton28.Click, LinkButton30.Click, LinkButton23.Click, LinkButton29.Click,
+            LinkButton36.Click, LinkButton32.Click, LinkButton33.Click, LinkButton34.Click,
+            LinkButton13.Click, LinkButton11.Click, LinkButton19.Click, LinkButton31.Click,
+            LinkButton20.Click, LinkButton35.Click, CreateSharedPasswordListsInPasswordsHomeButton.Click,
+            CreatePrivatePasswordListsInPasswordsHomeButton.Click, DragNDropButton.Click,
+            EnablePasswordResetButton.Click, ClientRSLLauncherButton.Click, WebRSLLauncherButton.Click,
+            RecordSesssionsButton.Click, RemoteSessioCredLinkButton.Click,
+            MatchingPasswordPermissions.Click, ManualLaunchButtons.Click
         Response.Redirect("~/admin/featureaccess/Permissions.aspx?Feature=" & CType(sender, Control).ID)
     End Sub
 
