@@ -20,6 +20,7 @@ http {
   server {
     listen 127.0.0.1:$PORT;
     root $PWD/src;
+    location ~* ^/(App_Data|bin|obj)/ { return 404; }
     location / {
       fastcgi_pass 127.0.0.1:$FCGI_PORT;
       include /etc/nginx/fastcgi_params;
@@ -46,5 +47,5 @@ set +e
 SITE=http://127.0.0.1:$PORT/ mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Tests.dll | tee "$run/tests.log"
 status=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$run/tests.log" | tail -1 |
-  { read -r total errors failed skipped; echo "$((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"; }
+  { read -r total errors failed skipped && echo "$((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"; }
 exit $status

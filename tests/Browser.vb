@@ -19,6 +19,10 @@ Public Class Browser
         Return Read(Client.GetAsync(path).Result)
     End Function
 
+    Public Function StatusOf(ByVal path As String) As HttpStatusCode
+        Return Client.GetAsync(path).Result.StatusCode
+    End Function
+
     ''' <summary>
     ''' Posts the form as __doPostBack(target, argument) does, with each text box's value and each
     ''' enabled list's checked value, then the given name and value pairs.

@@ -1,4 +1,5 @@
 Imports System.Collections.Generic
+Imports System.Net
 
 Public Class OptionsTests
     <Fact>
@@ -23,5 +24,6 @@ Public Class OptionsTests
         For Each list As String In {"HideRSLControls", "HideClientButtonsRemoteSites", "SessionRecordingWarning"}
             Assert.Equal(chosen(list), again.Value(list))
         Next
+        Assert.Equal(HttpStatusCode.NotFound, again.StatusOf("App_Data/settings.xml"))
     End Sub
 End Class
